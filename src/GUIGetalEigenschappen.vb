@@ -9,6 +9,7 @@ Public Class GUIGetalEigenschappen
         even.AutoCheck = False
         oneven.AutoCheck = False
         priemgetal.AutoCheck = False
+        geluksgetal.AutoCheck = False
         Toon.Enabled = False               'Disable "Toon" Button bij opstarten
     End Sub
 

@@ -86,4 +86,14 @@ Public Class FormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub KlikOpVakje_VinktNietsAan()
+        Using form = Getoond()
+            For Each box As CheckBox In {form.even, form.oneven, form.priemgetal, form.perfectgetal, form.geluksgetal}
+                Beschermd(box, "OnClick", EventArgs.Empty)
+            Next
+            Assert.Equal("", Aangevinkt(form))
+        End Using
+    End Sub
+
 End Class
