@@ -7,9 +7,13 @@ Public Class FormTests
         Return form
     End Function
 
+    Private Shared Function Vakjes(ByVal form As GUIGetalEigenschappen) As CheckBox()
+        Return {form.even, form.oneven, form.priemgetal, form.perfectgetal, form.geluksgetal}
+    End Function
+
     Private Shared Function Aangevinkt(ByVal form As GUIGetalEigenschappen) As String
         Dim namen As New List(Of String)
-        For Each box As CheckBox In {form.even, form.oneven, form.priemgetal, form.perfectgetal, form.geluksgetal}
+        For Each box As CheckBox In Vakjes(form)
             If box.Checked Then namen.Add(box.Name)
         Next
         Return String.Join(",", namen)
@@ -89,7 +93,7 @@ Public Class FormTests
     <Fact>
     Public Sub KlikOpVakje_VinktNietsAan()
         Using form = Getoond()
-            For Each box As CheckBox In {form.even, form.oneven, form.priemgetal, form.perfectgetal, form.geluksgetal}
+            For Each box As CheckBox In Vakjes(form)
                 Beschermd(box, "OnClick", EventArgs.Empty)
             Next
             Assert.Equal("", Aangevinkt(form))
