@@ -20,12 +20,10 @@ Public Class GUIGetalEigenschappen
 
     Private Sub Toon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Toon.Click
 
-        Dim invoer As String = Txtinvoer.Text
-
         Try
             ' Convert.ToInt32 throws on non-numeric text and on values outside the Int32 range;
             ' any exception in this Try, including from Getal, ends in the reset below.
-            Dim waarde As Integer = Convert.ToInt32(invoer)
+            Dim waarde As Integer = Convert.ToInt32(Txtinvoer.Text)
             Dim Nummer As Getal  'maak object "getal" met constructor "getal(ingetypte waarde)" staat in methodes "getal"
             Nummer = New Getal(waarde)
 
